@@ -81,6 +81,7 @@ Public Class FrmPosBatchPhotosResizerTests
     Public Sub LoadSetsUpTheWindowAndCloseDropsTheRotator()
         Assert.Equal(20, MainForm.CtlPosBasicBatch1.FreeVersionMaxFileLimit)
         Assert.Equal("640 x 480", MainForm.CtlPosBasicBatch1.Controls.OfType(Of ComboBox)().Single().Text)
+        Assert.All({MainForm.GetPerfectPhotoAIURL, MainForm.RalteVelSnapURL, MainForm.OnlinePhotoCrop}, Sub(Link) Assert.StartsWith("http://", Link.LinkURL))
         Assert.NotNull(MainForm.MessageRotator)
         Assert.True(MainForm.TimerMessager.Enabled)
         Dim Deadline As Date = Now.AddSeconds(10)
