@@ -77,7 +77,7 @@ Public Class FrmPosBatchPhotosResizer
         MessageRotator = New PosMessageLib.NET.ClsRotator
         ' The rotator saves its temporary messages under AppDataRoot, so AppDataRoot must be set
         ' before this line.
-        MessageRotator.ClassTempMsgSavePath = (MdlMain.AppDataRoot)
+        MessageRotator.ClassTempMsgSavePath = MdlMain.AppDataRoot
         MessageRotator.UserMustAllowAdsInOrderToRunTheSoftware = False
         MessageRotator.MsgSendMacAddr = True
         ' The timer starts last because its tick dereferences MessageRotator, which must already
